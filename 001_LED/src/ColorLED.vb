@@ -1,0 +1,102 @@
+Public Class ColorLED
+    Inherits System.Windows.Forms.UserControl
+    ''' <summary>
+    ''' A new lamp starts lit, on colour 0, black.
+    ''' </summary>
+    Dim index As Integer = 0
+    Dim illum As Boolean = True
+
+    Public Property lit() As Boolean
+        Get
+            Return illum
+        End Get
+        Set(ByVal ison As Boolean)
+            ' Redraws only on a real change, so setting the same value again does not repaint.
+            If ison <> illum Then
+                illum = ison
+                ColorLED_Update()
+            End If
+        End Set
+    End Property
+
+    Public Property color() As Integer
+        Get
+            Return index
+        End Get
+        Set(ByVal i As Integer)
+            ' Keeps the index within the eight colour cases, so 10 becomes 2.
+            i = i Mod 8
+            If i <> index Then
+                index = i
+                ColorLED_Update()
+            End If
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Draws straight onto the control; called from the setters, Paint and EnabledChanged.
+    ''' </summary>
+    Private Sub ColorLED_Update()
+        Dim leddisp As New System.Drawing.Drawing2D.GraphicsPath
+        ' The ellipse is inset so its one-pixel outline stays inside the control; a 16 by 16
+        ' control gives a 13 by 13 circle at 1,1.
+        leddisp.AddEllipse(1, 1, Me.Width - 3, Me.Height - 3)
+        Dim ghibli As New System.Drawing.Drawing2D.PathGradientBrush(leddisp)
+        Dim gashogi() As System.Drawing.Color = New System.Drawing.Color() {System.Drawing.Color.LightGray}
+        Dim pingpong As Pen = New Pen(System.Drawing.Color.DarkSlateGray, 1)
+        Dim painter As Graphics
+        painter = Me.CreateGraphics
+        painter.Clear(BackColor)
+        ' Disabled takes precedence over lit and colour, so a disabled lamp always shows the faded
+        ' grey.
+        If Me.Enabled Then
+            If illum Then
+                Select Case index
+                    Case 0
+                        gashogi(0) = System.Drawing.Color.Black
+                        pingpong.Color = System.Drawing.Color.DarkSlateGray
+                    Case 1
+                        gashogi(0) = System.Drawing.Color.Sienna
+                        pingpong.Color = System.Drawing.Color.SaddleBrown
+                    Case 2
+                        gashogi(0) = System.Drawing.Color.OrangeRed
+                        pingpong.Color = System.Drawing.Color.DarkRed
+                    Case 3
+                        gashogi(0) = System.Drawing.Color.Orange
+                        pingpong.Color = System.Drawing.Color.DarkOrange
+                    Case 4
+                        gashogi(0) = System.Drawing.Color.Gold
+                        pingpong.Color = System.Drawing.Color.DarkSlateGray
+                    Case 5
+                        gashogi(0) = System.Drawing.Color.LimeGreen
+                        pingpong.Color = System.Drawing.Color.DarkGreen
+                    Case 6
+                        gashogi(0) = System.Drawing.Color.Blue
+                        pingpong.Color = System.Drawing.Color.DarkBlue
+                    Case 7
+                        gashogi(0) = System.Drawing.Color.Purple
+                        pingpong.Color = System.Drawing.Color.Indigo
+                End Select
+            Else
+                gashogi(0) = System.Drawing.Color.LightGray
+                pingpong.Color = System.Drawing.Color.DarkSlateGray
+            End If
+        Else
+            gashogi(0) = System.Drawing.Color.LightGray
+            pingpong.Color = System.Drawing.Color.WhiteSmoke
+        End If
+        ' Only the edge colour is set; the brush shades from it towards its centre colour.
+        ghibli.SurroundColors = gashogi
+        painter.SmoothingMode = System.Drawing.Drawing2D.SmoothingMode.AntiAlias
+        painter.FillPath(ghibli, leddisp)
+        painter.DrawPath(pingpong, leddisp)
+    End Sub
+
+    Private Sub ColorLED_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
+        ColorLED_Update()
+    End Sub
+
+    Private Sub ColorLED_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+        ColorLED_Update()
+    End Sub
+End Class

@@ -1,0 +1,62 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents VendorLotCode As System.Windows.Forms.TextBox
+    Friend WithEvents Label159 As System.Windows.Forms.Label
+    Friend WithEvents ChkSumExtGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents ChkSumExtCalc As System.Windows.Forms.TextBox
+    Friend WithEvents Label136 As System.Windows.Forms.Label
+    Friend WithEvents ChkSumExtStored As System.Windows.Forms.TextBox
+    Friend WithEvents Label137 As System.Windows.Forms.Label
+    Friend WithEvents ReadWriteByte As System.Windows.Forms.TabPage
+    Friend WithEvents Label139 As System.Windows.Forms.Label
+    Friend WithEvents GeneralCharGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents Label141 As System.Windows.Forms.Label
+    Friend WithEvents SingleByteASCII As System.Windows.Forms.TextBox
+    Friend WithEvents SingleByteGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents SingleByteWrite As System.Windows.Forms.Button
+    Friend WithEvents SingleByteRead As System.Windows.Forms.Button
+    Friend WithEvents SingleByteBinary As System.Windows.Forms.TextBox
+    Friend WithEvents SingleByteHex As System.Windows.Forms.TextBox
+    Friend WithEvents Label145 As System.Windows.Forms.Label
+    Friend WithEvents Label144 As System.Windows.Forms.Label
+    Friend WithEvents Label143 As System.Windows.Forms.Label
+    Friend WithEvents Label146 As System.Windows.Forms.Label
+    Friend WithEvents MultiByteGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents MultiByteCount As System.Windows.Forms.TextBox
+    Friend WithEvents Label151 As System.Windows.Forms.Label
+    Friend WithEvents Label138 As System.Windows.Forms.Label
+    Friend WithEvents MultiByteStartAddr As System.Windows.Forms.TextBox
+    Friend WithEvents MultiByteRead As System.Windows.Forms.Button
+    Friend WithEvents Label148 As System.Windows.Forms.Label
+    Friend WithEvents Label149 As System.Windows.Forms.Label
+    Friend WithEvents Label150 As System.Windows.Forms.Label
+    Friend WithEvents Label142 As System.Windows.Forms.Label
+    Friend WithEvents Label147 As System.Windows.Forms.Label
+    Private WithEvents SingleByteAddress As System.Windows.Forms.TextBox
+    Friend WithEvents CommStatus As System.Windows.Forms.ListBox
+    Friend WithEvents UpdateT As System.Windows.Forms.Timer
+    Friend WithEvents CommStatusGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents InitComm As System.Windows.Forms.Button
+    Friend WithEvents Label152 As System.Windows.Forms.Label
+    Friend WithEvents Label153 As System.Windows.Forms.Label
+    Friend WithEvents HostSupplyBox As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox19 As System.Windows.Forms.GroupBox
+    Friend WithEvents VRX As System.Windows.Forms.TextBox
+    Friend WithEvents IRX As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox20 As System.Windows.Forms.GroupBox
+    Friend WithEvents VTX As System.Windows.Forms.TextBox
+    Friend WithEvents ITX As System.Windows.Forms.TextBox
+    Friend WithEvents Label154 As System.Windows.Forms.Label
+    Friend WithEvents ID_PageUpdate As System.Windows.Forms.Button
+    Friend WithEvents MultiByteDisplay As System.Windows.Forms.ListBox
+    Friend WithEvents GenCharPowerClass As System.Windows.Forms.TextBox
+    Friend WithEvents Label157 As System.Windows.Forms.Label
+    Friend WithEvents StandSONET As System.Windows.Forms.TextBox
+    Friend WithEvents Stand1GEnet As System.Windows.Forms.TextBox
+    Friend WithEvents Stand10GEnet As System.Windows.Forms.TextBox
+    Friend WithEvents StandFCTech As System.Windows.Forms.TextBox
+    Friend WithEvents StandFCLength As System.Windows.Forms.TextBox
+    Friend WithEvents StandIBSpeed As System.Windows.Forms.TextBox
+
+End Class

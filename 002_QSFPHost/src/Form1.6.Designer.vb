@@ -1,0 +1,60 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents MonitorTemp As System.Windows.Forms.TextBox
+    Friend WithEvents MonitorVCC As System.Windows.Forms.TextBox
+    Friend WithEvents MaskAlarmWarnGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents MaskWarnGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents MaskWarnLoTemp As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskWarnHiTemp As System.Windows.Forms.RadioButton
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents MaskWarnLoVCC As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskWarnHiVCC As System.Windows.Forms.RadioButton
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents MaskWarnBiasLoTX4 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskWarnBiasHiTX4 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskWarnBiasLoTX3 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskWarnBiasHiTX3 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskWarnBiasLoTX2 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskWarnBiasHiTX2 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskWarnBiasLoTX1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents MaskWarnBiasHiTX1 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskWarnPowerLoRX4 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskWarnPowerHiRX4 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskWarnPowerLoRX3 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskWarnPowerHiRX3 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskWarnPowerLoRX2 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskWarnPowerHiRX2 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskWarnPowerLoRX1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents MaskWarnPowerHiRX1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents MaskWarnSetAll As System.Windows.Forms.Button
+    Friend WithEvents MaskWarnClearAll As System.Windows.Forms.Button
+    Friend WithEvents MaskAlarmGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MaskAlarmLoTemp As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskAlarmHiTemp As System.Windows.Forms.RadioButton
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents MaskAlarmLoVCC As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskAlarmHiVCC As System.Windows.Forms.RadioButton
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents MaskAlarmBiasLoTX4 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskAlarmBiasHiTX4 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskAlarmBiasLoTX3 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskAlarmBiasHiTX3 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskAlarmBiasLoTX2 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskAlarmBiasHiTX2 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskAlarmBiasLoTX1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents MaskAlarmBiasHiTX1 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskAlarmPowerLoRX4 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskAlarmPowerHiRX4 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskAlarmPowerLoRX3 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskAlarmPowerHiRX3 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskAlarmPowerLoRX2 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskAlarmPowerHiRX2 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskAlarmPowerLoRX1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents MaskAlarmPowerHiRX1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents MaskAlarmSetAll As System.Windows.Forms.Button
+    Friend WithEvents MaskAlarmClearAll As System.Windows.Forms.Button
+    Friend WithEvents MaskStatusGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents MaskStatusSetAll As System.Windows.Forms.Button
+    Friend WithEvents MaskStatusClearAll As System.Windows.Forms.Button
+    Friend WithEvents MaskTXFaultGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents MaskFaultTX4 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskFaultTX3 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskFaultTX2 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskFaultTX1 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskRXLOSGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents MaskLOS_RX4 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskLOS_RX3 As System.Windows.Forms.RadioButton
+    Friend WithEvents MaskLOS_RX2 As System.Windows.Forms.RadioButton
+End Class

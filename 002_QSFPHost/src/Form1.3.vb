@@ -24,7 +24,7 @@ Partial Friend Class Form1
         'ModPresent_NO_LED
         '
         Me.ModPresent_NO_LED.BackColor = System.Drawing.SystemColors.Control
-        Me.ModPresent_NO_LED.color = LED.ColorLED.colors.Off
+        Me.ModPresent_NO_LED.color = LED.LedState.Off
         Me.ModPresent_NO_LED.lit = True
         Me.ModPresent_NO_LED.Location = New System.Drawing.Point(153, 30)
         Me.ModPresent_NO_LED.Name = "ModPresent_NO_LED"
@@ -34,7 +34,7 @@ Partial Friend Class Form1
         'ModPresent_YES_LED
         '
         Me.ModPresent_YES_LED.BackColor = System.Drawing.SystemColors.Control
-        Me.ModPresent_YES_LED.color = LED.ColorLED.colors.Red
+        Me.ModPresent_YES_LED.color = LED.LedState.Red
         Me.ModPresent_YES_LED.lit = True
         Me.ModPresent_YES_LED.Location = New System.Drawing.Point(153, 11)
         Me.ModPresent_YES_LED.Name = "ModPresent_YES_LED"

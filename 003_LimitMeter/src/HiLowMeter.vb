@@ -22,7 +22,6 @@ Public Class HiLowMeter
         For i As Integer = 0 To 3
             boxes(i) = New NumericUpDown()
             boxes(i).Tag = i
-            boxes(i).TextAlign = HorizontalAlignment.Right
             AddHandler boxes(i).ValueChanged, AddressOf Box_ValueChanged
             Me.Controls.Add(boxes(i))
         Next

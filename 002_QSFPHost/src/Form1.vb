@@ -9,6 +9,12 @@ Partial Friend Class Form1
     ''' together with it.
     ''' </summary>
     Private components As System.ComponentModel.IContainer
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
     ''' <summary>
     ''' A WithEvents field acts like a property. Assigning a new object to it moves every handler
     ''' declared with Handles on this field from the old object to the new one, and assigning
@@ -177,4 +183,204 @@ Partial Friend Class Form1
     ''' is Nothing until assigned.
     ''' </summary>
     Friend frmMy As Form1
+    ''' <summary>
+    ''' Each flag LED, mask button and control button with its page (-1 for the lower page), byte and bit.
+    ''' </summary>
+    Private bitOf As New Dictionary(Of Control, Integer())
+    ''' <summary>
+    ''' The flag bytes 3 to 13 as last read, and the bits whose LEDs show FlagHistory instead.
+    ''' </summary>
+    Private flagsNow(10) As Byte
+    Private historyOn(10) As Byte
+
+    '-The adapter link------------------------------------------------
+    ''' <summary>
+    ''' Sends one command with its arguments and returns the reply, whose first byte is donebyte;
+    ''' Nothing when it failed, after saying so in CommStatus.
+    ''' </summary>
+    Private Function Exchange(ByVal ParamArray command() As Byte) As Byte()
+        Dim reply() As Byte = Nothing
+        If MyHID Is Nothing OrElse Not MyHID.WriteReport(command) OrElse Not MyHID.ReadReport(reply) Then
+            ShowProblem("No reply from the HFRD-31.0 adapter.")
+            Return Nothing
+        End If
+        If reply(0) <> donebyte Then
+            ShowProblem("The adapter reports a failure of command " & command(0) & ".")
+            Return Nothing
+        End If
+        Return reply
+    End Function
+
+    ''' <summary>
+    ''' Reads count bytes of a two-wire device from address start into ReadData(start) onwards.
+    ''' </summary>
+    Private Function ReadBytes(ByVal device As Byte, ByVal start As Integer, ByVal count As Integer) As Boolean
+        For offset As Integer = 0 To count - 1 Step 128
+            Dim n As Integer = Math.Min(128, count - offset)
+            Dim reply() As Byte = Exchange(dotwpacketread, device, CByte(start + offset), CByte(n))
+            If reply Is Nothing Then Return False
+            Array.Copy(reply, 1, ReadData, start + offset, n)
+        Next
+        Return True
+    End Function
+
+    Private Function WriteBytes(ByVal device As Byte, ByVal start As Integer, ByVal ParamArray data() As Byte) As Boolean
+        Dim command(3 + data.Length) As Byte
+        command(0) = dotwpacketwrite
+        command(1) = device
+        command(2) = CByte(start)
+        command(3) = CByte(data.Length)
+        data.CopyTo(command, 4)
+        Return Exchange(command) IsNot Nothing
+    End Function
+
+    ''' <summary>
+    ''' Reads module bytes into ReadData; page -1 reads as byte 127 stands, page 0 to 3 selects that
+    ''' upper page first and afterwards gives byte 127 back the Read/Write Byte tab's MemPage.
+    ''' </summary>
+    Friend Function ReadModule(ByVal page As Integer, ByVal start As Integer, ByVal count As Integer) As Boolean
+        If page < 0 Then Return ReadBytes(ModuleQSFP, start, count)
+        Return WriteBytes(ModuleQSFP, 127, CByte(page)) AndAlso ReadBytes(ModuleQSFP, start, count) AndAlso WriteBytes(ModuleQSFP, 127, MemPage)
+    End Function
+
+    Friend Function WriteModule(ByVal page As Integer, ByVal start As Integer, ByVal ParamArray data() As Byte) As Boolean
+        If page < 0 Then Return WriteBytes(ModuleQSFP, start, data)
+        Return WriteBytes(ModuleQSFP, 127, CByte(page)) AndAlso WriteBytes(ModuleQSFP, start, data) AndAlso WriteBytes(ModuleQSFP, 127, MemPage)
+    End Function
+
+    Private Sub ShowProblem(ByVal message As String)
+        CommStatus.Items.Add(message)
+        CommStatus.TopIndex = CommStatus.Items.Count - 1
+        CommStatusOK_LED.lit = False
+        CommStatusWarning_LED.lit = True
+    End Sub
+
+    '-Initialize------------------------------------------------------
+    Private Sub InitComm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InitComm.Click
+        UpdateT.Enabled = False
+        TabControl1.Enabled = False
+        CommStatusOK_LED.lit = False
+        CommStatusWarning_LED.lit = False
+        If bitOf.Count = 0 Then MapBits()
+        MyDeviceManagement = New DeviceManagement()
+        MyDeviceDetected = MyDeviceManagement.FindDevice(MyDevicePathName)
+        If Not MyDeviceDetected Then
+            ShowProblem("HFRD-31.0 adapter not found.")
+            Return
+        End If
+        If MyHID Is Nothing Then MyHID = New Hid(MyDevicePathName)
+        Dim pins() As Byte = Nothing
+        If Exchange(doinit) IsNot Nothing Then pins = Exchange(doportaread)
+        If pins Is Nothing Then Return
+        ModPresent_YES_LED.lit = (pins(1) And MODULE_PRESENT) <> 0
+        ModPresent_NO_LED.lit = Not ModPresent_YES_LED.lit
+        If Not ModPresent_YES_LED.lit Then
+            ShowProblem("No module in the adapter.")
+            Return
+        End If
+        Array.Clear(FlagHistory, 0, FlagHistory.Length)
+        If Not WriteModule(-1, 127, MemPage) Then Return
+        CommStatus.Items.Add("Adapter and module initialized.")
+        CommStatusOK_LED.lit = True
+        TabControl1.Enabled = True
+        UpdateT.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Fills bitOf: the Monitor tab's flag LEDs (flag byte 3 + i) and their mask buttons.
+    ''' </summary>
+    Private Sub MapBits()
+        For n As Integer = 1 To 4
+            MapFlag("Flag", "LOS_TX" & n & "_LED", 3, 3 + n)
+            MapFlag("Flag", "LOS_RX" & n & "_LED", 3, n - 1)
+            MapFlag("Flag", "FaultTX" & n & "_LED", 4, n - 1)
+            MapLimits("Flag", "_LED", 9 + (n - 1) \ 2, 7 - 4 * ((n - 1) Mod 2), "Power", "RX" & n)
+            MapLimits("Flag", "_LED", 11 + (n - 1) \ 2, 7 - 4 * ((n - 1) Mod 2), "Bias", "TX" & n)
+        Next
+        MapLimits("Flag", "_LED", 6, 7, "", "Temp")
+        MapLimits("Flag", "_LED", 7, 7, "", "VCC")
+    End Sub
+
+    ''' <summary>
+    ''' Maps the high alarm, low alarm, high warning and low warning of one quantity, from bit top down.
+    ''' </summary>
+    Private Sub MapLimits(ByVal kind As String, ByVal suffix As String, ByVal flagByte As Integer, ByVal top As Integer, ByVal what As String, ByVal where As String)
+        MapFlag(kind, "Alarm" & what & "Hi" & where & suffix, flagByte, top)
+        MapFlag(kind, "Alarm" & what & "Lo" & where & suffix, flagByte, top - 1)
+        MapFlag(kind, "Warn" & what & "Hi" & where & suffix, flagByte, top - 2)
+        MapFlag(kind, "Warn" & what & "Lo" & where & suffix, flagByte, top - 3)
+    End Sub
+
+    Private Sub MapFlag(ByVal kind As String, ByVal name As String, ByVal flagByte As Integer, ByVal bit As Integer)
+        bitOf(Controls.Find(kind & name, True)(0)) = New Integer() {-1, flagByte, bit}
+    End Sub
+
+    '-Monitor tab-----------------------------------------------------
+    Private Sub UpdateT_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateT.Tick
+        Dim readFlags As Boolean = FlagPolling.Checked
+        Dim pins() As Byte = Nothing
+        If FlagHW_Int_Line.Checked Then pins = Exchange(doportaread)
+        If (FlagHW_Int_Line.Checked AndAlso pins Is Nothing) OrElse Not ReadModule(-1, 2, 48) Then
+            UpdateT.Enabled = False
+            ShowProblem("Monitoring stopped: the module could not be read.")
+            Return
+        End If
+        If FlagHW_Int_Line.Checked Then readFlags = (pins(1) And MODULE_INTERRUPT_L) = 0
+        If FlagSW_IntBit.Checked Then readFlags = (ReadData(2) And 2) = 0
+        Dim temp As Double = MonToDec(ReadData(22), ReadData(23))
+        If temp >= 32768 Then temp -= 65536
+        MonitorTemp.Text = (temp / 256).ToString("0.0") & " C"
+        MonitorVCC.Text = (MonToDec(ReadData(26), ReadData(27)) / 10000).ToString("0.000") & " V"
+        Dim power() As TextBox = {MonitorPowerRX1, MonitorPowerRX2, MonitorPowerRX3, MonitorPowerRX4}
+        Dim bias() As TextBox = {MonitorBiasTX1, MonitorBiasTX2, MonitorBiasTX3, MonitorBiasTX4}
+        For n As Integer = 0 To 3
+            power(n).Text = (MonToDec(ReadData(34 + 2 * n), ReadData(35 + 2 * n)) / 10000).ToString("0.000") & " mW"
+            bias(n).Text = (MonToDec(ReadData(42 + 2 * n), ReadData(43 + 2 * n)) * 0.002).ToString("0.000") & " mA"
+        Next
+        If readFlags Then
+            Array.Copy(ReadData, 3, flagsNow, 0, 11)
+            For i As Integer = 0 To 10
+                FlagHistory(i) = FlagHistory(i) Or flagsNow(i)
+            Next
+        End If
+        ShowFlags()
+    End Sub
+
+    ''' <summary>
+    ''' Lights each flag LED whose flag is set: latched in FlagHistory where its group's history is
+    ''' on, else as last read.
+    ''' </summary>
+    Private Sub ShowFlags()
+        For Each pair As KeyValuePair(Of Control, Integer()) In bitOf
+            If TypeOf pair.Key Is LED.ColorLED Then
+                Dim i As Integer = pair.Value(1) - 3
+                Dim shown As Integer = (FlagHistory(i) And historyOn(i)) Or (flagsNow(i) And Not historyOn(i))
+                CType(pair.Key, LED.ColorLED).lit = ((shown >> pair.Value(2)) And 1) = 1
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The flags of the group (Status, Alarm or Warn) that a button's name tells.
+    ''' </summary>
+    Private Function GroupMask(ByVal name As String) As Byte()
+        If name.Contains("Status") Then Return StatusMask
+        If name.Contains("Alarm") Then Return AlarmMask
+        Return WarnMask
+    End Function
+
+    Private Sub FlagHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FlagStatusHistoryON.Click, FlagStatusHistoryOFF.Click, FlagStatusHistoryClear.Click, FlagAlarmHistoryON.Click, FlagAlarmHistoryOFF.Click, FlagAlarmHistoryClear.Click, FlagWarnHistoryON.Click, FlagWarnHistoryOFF.Click, FlagWarnHistoryClear.Click
+        Dim name As String = CType(sender, Control).Name
+        Dim group() As Byte = GroupMask(name)
+        For i As Integer = 0 To 10
+            If name.EndsWith("ON") Then
+                historyOn(i) = historyOn(i) Or group(i)
+            ElseIf name.EndsWith("OFF") Then
+                historyOn(i) = historyOn(i) And Not group(i)
+            Else
+                FlagHistory(i) = FlagHistory(i) And Not group(i)
+            End If
+        Next
+        ShowFlags()
+    End Sub
 End Class

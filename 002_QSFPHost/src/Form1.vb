@@ -280,6 +280,7 @@ Partial Friend Class Form1
         End If
         Array.Clear(FlagHistory, 0, FlagHistory.Length)
         If Not WriteModule(-1, 127, MemPage) Then Return
+        CType(Controls.Find("MemSelectUpper0" & MemPage, True)(0), RadioButton).Checked = True
         CommStatus.Items.Add("Adapter and module initialized.")
         CommStatusOK_LED.lit = True
         TabControl1.Enabled = True
@@ -382,5 +383,95 @@ Partial Friend Class Form1
             End If
         Next
         ShowFlags()
+    End Sub
+
+    '-Read/Write Byte tab---------------------------------------------
+    Private Sub MemSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MemSelectUpper00.Click, MemSelectUpper01.Click, MemSelectUpper02.Click, MemSelectUpper03.Click
+        ' The button's name ends with its page.
+        MemPage = CByte(Strings.Right(CType(sender, Control).Name, 2))
+        WriteModule(-1, 127, MemPage)
+    End Sub
+
+    ''' <summary>
+    ''' Reads a decimal module address, 0 to 255, from a box; says so in CommStatus when it is not one.
+    ''' </summary>
+    Private Function ParseAddress(ByVal box As TextBox, ByRef address As Integer) As Boolean
+        If Integer.TryParse(box.Text, address) AndAlso address >= 0 AndAlso address <= 255 Then Return True
+        ShowProblem("The address must be a decimal number from 0 to 255.")
+        Return False
+    End Function
+
+    Private Sub SingleByteRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SingleByteRead.Click
+        Dim address As Integer
+        If ParseAddress(SingleByteAddress, address) AndAlso ReadModule(-1, address, 1) Then ShowByte(ReadData(address))
+    End Sub
+
+    ''' <summary>
+    ''' Shows a byte in the three boxes; each box's Tag keeps what was shown, to tell an edit.
+    ''' </summary>
+    Private Sub ShowByte(ByVal value As Byte)
+        SingleByteHex.Text = value.ToString("X2")
+        SingleByteBinary.Text = Convert.ToString(value, 2).PadLeft(8, "0"c)
+        SingleByteASCII.Text = ChrW(value)
+        For Each box As TextBox In New TextBox() {SingleByteHex, SingleByteBinary, SingleByteASCII}
+            box.Tag = box.Text
+        Next
+    End Sub
+
+    Private Sub SingleByteWrite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SingleByteWrite.Click
+        Dim address As Integer
+        If Not ParseAddress(SingleByteAddress, address) Then Return
+        Dim edited As New List(Of TextBox)
+        For Each box As TextBox In New TextBox() {SingleByteHex, SingleByteBinary, SingleByteASCII}
+            If box.Text <> "" AndAlso box.Text <> CStr(box.Tag) Then edited.Add(box)
+        Next
+        If edited.Count <> 1 Then
+            ShowProblem("Enter the new value in one box: ASCII or Hex or Binary.")
+            Return
+        End If
+        Dim text As String = edited(0).Text
+        Dim value As Integer = -1
+        If edited(0) Is SingleByteHex Then
+            If text.Length <= 2 AndAlso Not Integer.TryParse(text, Globalization.NumberStyles.AllowHexSpecifier, Nothing, value) Then value = -1
+        ElseIf edited(0) Is SingleByteBinary Then
+            If text.Length <= 8 AndAlso text.Trim("01".ToCharArray()) = "" Then value = Convert.ToInt32(text, 2)
+        ElseIf text.Length = 1 AndAlso AscW(text) <= 255 Then
+            value = AscW(text)
+        End If
+        If value < 0 Then
+            ShowProblem("""" & text & """ is not one byte in " & edited(0).Name.Substring(10) & ".")
+            Return
+        End If
+        If WriteModule(-1, address, CByte(value)) AndAlso ReadModule(-1, address, 1) Then ShowByte(ReadData(address))
+    End Sub
+
+    Private Sub MultiByteRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MultiByteRead.Click
+        Dim start, count As Integer
+        If Not ParseAddress(MultiByteStartAddr, start) Then Return
+        If Not Integer.TryParse(MultiByteCount.Text, count) OrElse count < 1 OrElse start + count > 256 Then
+            ShowProblem("The byte count must be a decimal number from 1 to " & (256 - start) & ".")
+            Return
+        End If
+        If Not ReadModule(-1, start, count) Then Return
+        MultiByteDisplay.Items.Clear()
+        For address As Integer = start To start + count - 1
+            Dim value As Byte = ReadData(address)
+            Dim shown As Char = If(value >= 32 AndAlso value < 127, ChrW(value), "."c)
+            MultiByteDisplay.Items.Add(String.Format("{0,3}       {1:X2}       {2}   {3}", address, value, Convert.ToString(value, 2).PadLeft(8, "0"c), shown))
+        Next
+    End Sub
+
+    Private Sub PasswordEnter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasswordEnter.Click
+        Dim password(3) As Byte
+        Dim boxes() As TextBox = {Password_123, Password_124, Password_125, Password_126}
+        For n As Integer = 0 To 3
+            Dim value As Integer
+            If boxes(n).Text.Length > 2 OrElse Not Integer.TryParse(boxes(n).Text, Globalization.NumberStyles.AllowHexSpecifier, Nothing, value) Then
+                ShowProblem("Password byte " & (123 + n) & " must be one byte in hex.")
+                Return
+            End If
+            password(n) = CByte(value)
+        Next
+        WriteModule(-1, 123, password)
     End Sub
 End Class

@@ -281,6 +281,7 @@ Partial Friend Class Form1
         Array.Clear(FlagHistory, 0, FlagHistory.Length)
         If Not WriteModule(-1, 127, MemPage) Then Return
         CType(Controls.Find("MemSelectUpper0" & MemPage, True)(0), RadioButton).Checked = True
+        If Not LoadBits() Then Return
         CommStatus.Items.Add("Adapter and module initialized.")
         CommStatusOK_LED.lit = True
         TabControl1.Enabled = True
@@ -291,15 +292,18 @@ Partial Friend Class Form1
     ''' Fills bitOf: the Monitor tab's flag LEDs (flag byte 3 + i) and their mask buttons.
     ''' </summary>
     Private Sub MapBits()
-        For n As Integer = 1 To 4
-            MapFlag("Flag", "LOS_TX" & n & "_LED", 3, 3 + n)
-            MapFlag("Flag", "LOS_RX" & n & "_LED", 3, n - 1)
-            MapFlag("Flag", "FaultTX" & n & "_LED", 4, n - 1)
-            MapLimits("Flag", "_LED", 9 + (n - 1) \ 2, 7 - 4 * ((n - 1) Mod 2), "Power", "RX" & n)
-            MapLimits("Flag", "_LED", 11 + (n - 1) \ 2, 7 - 4 * ((n - 1) Mod 2), "Bias", "TX" & n)
+        For Each kind As String In New String() {"Flag", "Mask"}
+            Dim suffix As String = If(kind = "Flag", "_LED", "")
+            For n As Integer = 1 To 4
+                MapFlag(kind, "LOS_TX" & n & suffix, 3, 3 + n)
+                MapFlag(kind, "LOS_RX" & n & suffix, 3, n - 1)
+                MapFlag(kind, "FaultTX" & n & suffix, 4, n - 1)
+                MapLimits(kind, suffix, 9 + (n - 1) \ 2, 7 - 4 * ((n - 1) Mod 2), "Power", "RX" & n)
+                MapLimits(kind, suffix, 11 + (n - 1) \ 2, 7 - 4 * ((n - 1) Mod 2), "Bias", "TX" & n)
+            Next
+            MapLimits(kind, suffix, 6, 7, "", "Temp")
+            MapLimits(kind, suffix, 7, 7, "", "VCC")
         Next
-        MapLimits("Flag", "_LED", 6, 7, "", "Temp")
-        MapLimits("Flag", "_LED", 7, 7, "", "VCC")
     End Sub
 
     ''' <summary>
@@ -312,8 +316,56 @@ Partial Friend Class Form1
         MapFlag(kind, "Warn" & what & "Lo" & where & suffix, flagByte, top - 3)
     End Sub
 
+    ''' <summary>
+    ''' Maps a flag LED to its flag byte, or a mask button to the mask of that flag byte: lower page
+    ''' 100-105 for flag bytes 3-8, page 03 242-245 for flag bytes 9-12.
+    ''' </summary>
     Private Sub MapFlag(ByVal kind As String, ByVal name As String, ByVal flagByte As Integer, ByVal bit As Integer)
-        bitOf(Controls.Find(kind & name, True)(0)) = New Integer() {-1, flagByte, bit}
+        If kind = "Flag" Then
+            MapBit(kind & name, -1, flagByte, bit)
+        ElseIf flagByte < 9 Then
+            MapBit(kind & name, -1, flagByte + 97, bit)
+        Else
+            MapBit(kind & name, 3, flagByte + 233, bit)
+        End If
+    End Sub
+
+    Private Sub MapBit(ByVal name As String, ByVal page As Integer, ByVal address As Integer, ByVal bit As Integer)
+        Dim c As Control = Controls.Find(name, True)(0)
+        bitOf(c) = New Integer() {page, address, bit}
+        If TypeOf c Is RadioButton Then AddHandler c.Click, AddressOf Bit_Click
+    End Sub
+
+    ''' <summary>
+    ''' Reads the mask bytes into MonitorMask and sets every mask button from the module.
+    ''' </summary>
+    Private Function LoadBits() As Boolean
+        If Not (ReadModule(-1, 86, 20) AndAlso ReadModule(3, 240, 6)) Then Return False
+        Array.Copy(ReadData, 100, MonitorMask, 0, 6)
+        Array.Copy(ReadData, 242, MonitorMask, 6, 4)
+        For Each pair As KeyValuePair(Of Control, Integer()) In bitOf
+            If TypeOf pair.Key Is RadioButton Then CType(pair.Key, RadioButton).Checked = ((ReadData(pair.Value(1)) >> pair.Value(2)) And 1) = 1
+        Next
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Toggles a button's bit on the module, then shows what the module holds.
+    ''' </summary>
+    Private Sub Bit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim b() As Integer = bitOf(CType(sender, Control))
+        If ReadModule(b(0), b(1), 1) Then WriteModule(b(0), b(1), ReadData(b(1)) Xor CByte(1 << b(2)))
+        LoadBits()
+    End Sub
+
+    Private Sub MaskAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaskStatusSetAll.Click, MaskStatusClearAll.Click, MaskAlarmSetAll.Click, MaskAlarmClearAll.Click, MaskWarnSetAll.Click, MaskWarnClearAll.Click
+        Dim name As String = CType(sender, Control).Name
+        Dim group() As Byte = GroupMask(name)
+        For i As Integer = 0 To 9
+            Dim value As Byte = If(name.EndsWith("SetAll"), MonitorMask(i) Or group(i), MonitorMask(i) And Not group(i))
+            If value <> MonitorMask(i) AndAlso Not WriteModule(If(i < 6, -1, 3), If(i < 6, 100 + i, 236 + i), value) Then Exit For
+        Next
+        LoadBits()
     End Sub
 
     '-Monitor tab-----------------------------------------------------

@@ -289,7 +289,7 @@ Partial Friend Class Form1
     End Sub
 
     ''' <summary>
-    ''' Fills bitOf: the Monitor tab's flag LEDs (flag byte 3 + i) and their mask buttons.
+    ''' Fills bitOf: the Monitor tab's flag LEDs (flag byte 3 + i), their mask buttons and the Controls tab's buttons.
     ''' </summary>
     Private Sub MapBits()
         For Each kind As String In New String() {"Flag", "Mask"}
@@ -303,6 +303,12 @@ Partial Friend Class Form1
             Next
             MapLimits(kind, suffix, 6, 7, "", "Temp")
             MapLimits(kind, suffix, 7, 7, "", "VCC")
+        Next
+        For n As Integer = 1 To 4
+            MapBit("TX" & n & "DisableOut", -1, 86, n - 1)
+            MapBit("RX" & n & "DisableOut", 3, 241, n + 3)
+            MapBit("TX" & n & "DisableSquelch", 3, 240, n - 1)
+            MapBit("RX" & n & "DisableSquelch", 3, 240, n + 3)
         Next
     End Sub
 
@@ -337,7 +343,7 @@ Partial Friend Class Form1
     End Sub
 
     ''' <summary>
-    ''' Reads the mask bytes into MonitorMask and sets every mask button from the module.
+    ''' Reads the mask bytes into MonitorMask and sets every mask and control button from the module.
     ''' </summary>
     Private Function LoadBits() As Boolean
         If Not (ReadModule(-1, 86, 20) AndAlso ReadModule(3, 240, 6)) Then Return False
@@ -346,8 +352,16 @@ Partial Friend Class Form1
         For Each pair As KeyValuePair(Of Control, Integer()) In bitOf
             If TypeOf pair.Key Is RadioButton Then CType(pair.Key, RadioButton).Checked = ((ReadData(pair.Value(1)) >> pair.Value(2)) And 1) = 1
         Next
+        ' Byte 93: bit 0 Power_override, bit 1 Power_set (low power).
+        PowerLimited.Checked = (ReadData(93) And 3) = 3
+        PowerFull.Checked = (ReadData(93) And 3) = 1
         Return True
     End Function
+
+    Private Sub Power_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PowerFull.Click, PowerLimited.Click
+        If ReadModule(-1, 93, 1) Then WriteModule(-1, 93, (ReadData(93) And CByte(&HFC)) Or If(sender Is PowerLimited, CByte(3), CByte(1)))
+        LoadBits()
+    End Sub
 
     ''' <summary>
     ''' Toggles a button's bit on the module, then shows what the module holds.

@@ -5,10 +5,14 @@ Imports QSFP_Host
 ''' </summary>
 Module Rig
     ''' <summary>
-    ''' A blank 640-byte image: lower page, then upper pages 00 to 03.
+    ''' A blank 640-byte image (lower page, then upper pages 00 to 03) of a module with every option.
     ''' </summary>
     Function NewImage() As Byte()
-        Return New Byte(639) {}
+        Dim image(639) As Byte
+        image(194) = &HF
+        image(195) = &HFE
+        image(221) = &H4
+        Return image
     End Function
 
     ''' <summary>

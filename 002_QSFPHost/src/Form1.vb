@@ -281,7 +281,7 @@ Partial Friend Class Form1
         Array.Clear(FlagHistory, 0, FlagHistory.Length)
         If Not WriteModule(-1, 127, MemPage) Then Return
         CType(Controls.Find("MemSelectUpper0" & MemPage, True)(0), RadioButton).Checked = True
-        If Not LoadBits() Then Return
+        If Not (LoadBits() AndAlso ReadIdentification()) Then Return
         CommStatus.Items.Add("Adapter and module initialized.")
         CommStatusOK_LED.lit = True
         TabControl1.Enabled = True
@@ -539,5 +539,129 @@ Partial Friend Class Form1
             password(n) = CByte(value)
         Next
         WriteModule(-1, 123, password)
+    End Sub
+
+    '-Identification and Options Available tabs-----------------------
+    Private Sub ID_PageUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ID_PageUpdate.Click
+        ReadIdentification()
+    End Sub
+
+    ''' <summary>
+    ''' Reads upper page 00 into ReadData and fills the Identification and Options Available tabs.
+    ''' </summary>
+    Private Function ReadIdentification() As Boolean
+        If Not ReadModule(0, 128, 128) Then Return False
+        GenCharModuleID.Text = Entry(ID_Table30, ReadData(128))
+        GenCharPowerClass.Text = Entry(PowerClass_Table31, ReadData(129) >> 6)
+        GenCharConnector.Text = Entry(Connector_Table32, ReadData(130))
+        GenCharEncoding.Text = Entry(Encoding_Table34, ReadData(139))
+        GenCharBitRate.Text = ReadData(140) * 100 & " Mb/s"
+        GenCharDeviceTech.Text = Entry(DeviceTech_Table37, ReadData(147) >> 4)
+        DeviceTechPopUp = GenCharDeviceTech.Text
+        ToolTip1.SetToolTip(GenCharDeviceTech, DeviceTechPopUp)
+        GenCharWLCenter.Text = MonToDec(ReadData(186), ReadData(187)) / 20 & " nm"
+        GenCharWLToler.Text = MonToDec(ReadData(188), ReadData(189)) / 200 & " nm"
+        GenCharMaxTemp.Text = ReadData(190) & " C"
+        GenCharCableLengthSM.Text = ReadData(142) & " km"
+        GenCharCableLengthOM3.Text = ReadData(143) * 2 & " m"
+        GenCharCableLengthOM2.Text = ReadData(144) & " m"
+        GenCharCableLengthOM1.Text = ReadData(145) & " m"
+        GenCharCableLengthCU.Text = ReadData(146) & " m"
+        ShowBits(GenCharExtRate, ExtendedRatePopUp, ExtendedRate_Table35, ReadData(141), 7)
+        ShowBits(Stand10GEnet, Stand10GEnetPopUp, TenGBE_Table33, ReadData(131), 7)
+        ShowBits(StandSONET, StandSONETPopUp, SONET_Table33, ReadData(132), 7)
+        ShowBits(Stand1GEnet, Stand1GEnetPopUp, GBE_Table33, ReadData(134), 7)
+        ShowBits(StandFCLength, StandFCLengthPopUp, FCLength_Table33, ReadData(135), 7)
+        ShowBits(StandFCTech, StandFCTechPopUp, FC_TxTech_Table33, (ReadData(135) And 7) * 256 + ReadData(136), 10)
+        ShowBits(StandFCMedium, StandFCMediumPopUp, FC_Medium_Table33, ReadData(137), 7)
+        ShowBits(StandFCSpeed, StandFCSpeedPopUp, FC_Speed_Table33, ReadData(138), 7)
+        ShowBits(StandIBTech, StandIBTechPopUp, IB_Medium_Table38, ReadData(164), 7)
+        ShowBits(StandIBSpeed, StandIBSpeedPopUp, IB_Speed_Table38, ReadData(164), 2)
+        VendorName.Text = Ascii(148, 16)
+        VendorOUI.Text = String.Format("{0:X2}-{1:X2}-{2:X2}", ReadData(165), ReadData(166), ReadData(167))
+        VendorPartNum.Text = Ascii(168, 16)
+        VendorRev.Text = Ascii(184, 2)
+        VendorSerNum.Text = Ascii(196, 16)
+        VendorDate.Text = Ascii(212, 6)
+        VendorLotCode.Text = Ascii(218, 2)
+        VendorMisc.Text = Ascii(224, 32)
+        ChkSumBaseStored.Text = ReadData(191).ToString("000")
+        ChkSumBaseCalc.Text = CheckSum(128, 190).ToString("000")
+        ChkSumExtStored.Text = ReadData(223).ToString("000")
+        ChkSumExtCalc.Text = CheckSum(192, 222).ToString("000")
+        ShowOption((ReadData(194) And 8) <> 0, OptRxSquelchYES_LED, OptRxSquelchNO_LED, "RX#DisableSquelch")
+        ShowOption((ReadData(194) And 4) <> 0, OptRxOutDisableYES_LED, OptRxOutDisableNO_LED, "RX#DisableOut")
+        ShowOption((ReadData(194) And 2) <> 0, OptTxSquelchDisableYES_LED, OptTxSquelchDisableNO_LED, "TX#DisableSquelch")
+        ShowOption((ReadData(194) And 1) <> 0, OptTxSquelchYES_LED, OptTxSquelchNO_LED)
+        ShowOption((ReadData(195) And &H80) <> 0, OptUpperMem02YES_LED, OptUpperMem02NO_LED, "MemSelectUpper02")
+        ShowOption((ReadData(195) And &H40) <> 0, OptUpperMem01YES_LED, OptUpperMem01NO_LED, "MemSelectUpper01")
+        ShowOption((ReadData(195) And &H20) <> 0, OptRateSelYES_LED, OptRateSelNO_LED, "RateSelGroupBox")
+        ShowOption((ReadData(195) And &H10) <> 0, OptTxOutDisableYES_LED, OptTxOutDisableNO_LED, "TX#DisableOut")
+        ShowOption((ReadData(195) And 8) <> 0, OptTxFaultYES_LED, OptTxFaultNO_LED, "FlagFaultTX#_LED", "MaskFaultTX#")
+        ShowOption((ReadData(195) And 4) <> 0, OptTxSquelchPaveYES_LED, OptTxSquelchPaveNO_LED)
+        ShowOption((ReadData(195) And 4) = 0, OptTxSquelchOMA_YES_LED, OptTxSquelchOMA_NO_LED)
+        ShowOption((ReadData(195) And 2) <> 0, OptTxLOS_YES_LED, OptTxLOS_NO_LED, "FlagLOS_TX#_LED", "MaskLOS_TX#")
+        ShowOption((ReadData(221) And 4) <> 0, OptRateByAppYES_LED, OptRateByAppNO_LED, "RateByAppGroupBox")
+        If (ReadData(129) And &H10) = 0 Then
+            GenCharCLEIcode.Text = "Not Available"
+        ElseIf ReadModule(2, 128, 10) Then
+            GenCharCLEIcode.Text = Ascii(128, 10)
+        End If
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' A table's entry, or the number itself where the table has none.
+    ''' </summary>
+    Private Function Entry(ByVal table() As String, ByVal index As Integer) As String
+        If index < table.Length Then Return table(index)
+        Return CStr(index)
+    End Function
+
+    ''' <summary>
+    ''' Lists in a box the table entries of the bits set in value, entry i naming bit top - i, and
+    ''' shows them one a line as the box's tooltip.
+    ''' </summary>
+    Private Sub ShowBits(ByVal box As TextBox, ByRef popUp As String, ByVal table() As String, ByVal value As Integer, ByVal top As Integer)
+        Dim names As New List(Of String)
+        For i As Integer = 0 To Math.Min(top, table.Length - 1)
+            If ((value >> (top - i)) And 1) = 1 Then names.Add(table(i))
+        Next
+        box.Text = String.Join(", ", names)
+        popUp = String.Join(vbCrLf, names)
+        ToolTip1.SetToolTip(box, popUp)
+    End Sub
+
+    ''' <summary>
+    ''' ReadData(start) onwards as text, non-printing bytes as dots, without the padding spaces.
+    ''' </summary>
+    Private Function Ascii(ByVal start As Integer, ByVal count As Integer) As String
+        Dim text As New System.Text.StringBuilder
+        For address As Integer = start To start + count - 1
+            text.Append(If(ReadData(address) >= 32 AndAlso ReadData(address) < 127, ChrW(ReadData(address)), "."c))
+        Next
+        Return text.ToString().Trim()
+    End Function
+
+    Private Function CheckSum(ByVal first As Integer, ByVal last As Integer) As Integer
+        Dim sum As Integer = 0
+        For address As Integer = first To last
+            sum += ReadData(address)
+        Next
+        Return sum And 255
+    End Function
+
+    ''' <summary>
+    ''' Lights the YES or the NO lamp of an option, and dims the controls of an absent one (# stands
+    ''' for channels 1 to 4).
+    ''' </summary>
+    Private Sub ShowOption(ByVal present As Boolean, ByVal yes As LED.ColorLED, ByVal no As LED.ColorLED, ByVal ParamArray dims() As String)
+        yes.lit = present
+        no.lit = Not present
+        For Each name As String In dims
+            For n As Integer = 1 To If(name.Contains("#"), 4, 1)
+                Controls.Find(name.Replace("#", CStr(n)), True)(0).Enabled = present
+            Next
+        Next
     End Sub
 End Class

@@ -66,7 +66,6 @@ Partial Friend Class Form1
         Me.TempGainUpDn.Name = "TempGainUpDn"
         Me.TempGainUpDn.Size = New System.Drawing.Size(70, 20)
         Me.TempGainUpDn.TabIndex = 425
-        Me.TempGainUpDn.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TempOffsetUpDn
         '
@@ -78,7 +77,6 @@ Partial Friend Class Form1
         Me.TempOffsetUpDn.Name = "TempOffsetUpDn"
         Me.TempOffsetUpDn.Size = New System.Drawing.Size(70, 20)
         Me.TempOffsetUpDn.TabIndex = 426
-        Me.TempOffsetUpDn.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'VccCalBox
         '
@@ -152,7 +150,6 @@ Partial Friend Class Form1
         Me.VccGainUpDn.Name = "VccGainUpDn"
         Me.VccGainUpDn.Size = New System.Drawing.Size(70, 20)
         Me.VccGainUpDn.TabIndex = 435
-        Me.VccGainUpDn.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'VccOffsetUpDn
         '
@@ -164,7 +161,6 @@ Partial Friend Class Form1
         Me.VccOffsetUpDn.Name = "VccOffsetUpDn"
         Me.VccOffsetUpDn.Size = New System.Drawing.Size(70, 20)
         Me.VccOffsetUpDn.TabIndex = 436
-        Me.VccOffsetUpDn.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'HFRD31_PowerOnSettings
         '

@@ -281,7 +281,7 @@ Partial Friend Class Form1
         Array.Clear(FlagHistory, 0, FlagHistory.Length)
         If Not WriteModule(-1, 127, MemPage) Then Return
         CType(Controls.Find("MemSelectUpper0" & MemPage, True)(0), RadioButton).Checked = True
-        If Not (LoadBits() AndAlso ReadIdentification()) Then Return
+        If Not (LoadBits() AndAlso ReadIdentification() AndAlso LoadSettings()) Then Return
         CommStatus.Items.Add("Adapter and module initialized.")
         CommStatusOK_LED.lit = True
         TabControl1.Enabled = True
@@ -663,5 +663,55 @@ Partial Friend Class Form1
                 Controls.Find(name.Replace("#", CStr(n)), True)(0).Enabled = present
             Next
         Next
+    End Sub
+
+    '-HFRD-31.0 Settings tab------------------------------------------
+    ''' <summary>
+    ''' The field of the adapter's settings byte that a button sets, and its value there.
+    ''' </summary>
+    Private Function SettingOf(ByVal button As RadioButton) As Byte()
+        Select Case button.Name
+            Case "RX_Out_ON" : Return New Byte() {1, 0}
+            Case "RX_Out_OFF" : Return New Byte() {1, 1}
+            Case "TX_Out_ON" : Return New Byte() {2, 0}
+            Case "TX_Out_OFF" : Return New Byte() {2, 2}
+            Case "RX_PE_3dB" : Return New Byte() {4, 0}
+            Case "RX_PE_6dB" : Return New Byte() {4, 4}
+            Case "TX_PE_3dB" : Return New Byte() {&H18, 0}
+            Case "TX_PE_6dB" : Return New Byte() {&H18, 8}
+            Case "TX_PE_9dB" : Return New Byte() {&H18, &H10}
+            Case Else : Return New Byte() {&H18, &H18}
+        End Select
+    End Function
+
+    Private Function SettingButtons() As RadioButton()
+        Return New RadioButton() {RX_Out_ON, RX_Out_OFF, TX_Out_ON, TX_Out_OFF, RX_PE_3dB, RX_PE_6dB, TX_PE_3dB, TX_PE_6dB, TX_PE_9dB, TX_PE_12dB}
+    End Function
+
+    ''' <summary>
+    ''' Reads the adapter's settings byte from its RAM copy and sets the buttons from it.
+    ''' </summary>
+    Private Function LoadSettings() As Boolean
+        If Not ReadBytes(HFRD31_pinsRAM, HFRD31_SettingsRAM, 1) Then Return False
+        For Each button As RadioButton In SettingButtons()
+            Dim field() As Byte = SettingOf(button)
+            button.Checked = (ReadData(HFRD31_SettingsRAM) And field(0)) = field(1)
+        Next
+        Return True
+    End Function
+
+    Private Sub Setting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RX_Out_ON.Click, RX_Out_OFF.Click, TX_Out_ON.Click, TX_Out_OFF.Click, RX_PE_3dB.Click, RX_PE_6dB.Click, TX_PE_3dB.Click, TX_PE_6dB.Click, TX_PE_9dB.Click, TX_PE_12dB.Click
+        Dim field() As Byte = SettingOf(CType(sender, RadioButton))
+        If ReadBytes(HFRD31_pinsRAM, HFRD31_SettingsRAM, 1) Then WriteBytes(HFRD31_pinsRAM, HFRD31_SettingsRAM, (ReadData(HFRD31_SettingsRAM) And Not field(0)) Or field(1))
+        LoadSettings()
+    End Sub
+
+    Private Sub PowerON_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PowerON_Save.Click
+        If ReadBytes(HFRD31_pinsRAM, HFRD31_SettingsRAM, 1) Then WriteBytes(HFRD31_pinsEEPROM, HFRD31_SettingsEEPROM, ReadData(HFRD31_SettingsRAM))
+    End Sub
+
+    Private Sub PowerON_Recall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PowerON_Recall.Click
+        If ReadBytes(HFRD31_pinsEEPROM, HFRD31_SettingsEEPROM, 1) Then WriteBytes(HFRD31_pinsRAM, HFRD31_SettingsRAM, ReadData(HFRD31_SettingsEEPROM))
+        LoadSettings()
     End Sub
 End Class

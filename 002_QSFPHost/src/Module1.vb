@@ -104,6 +104,11 @@ Module Module1
     Public Const MODULE_INTERRUPT_L As Byte = &H2
     Public Const HFRD31_pinsRAM As Byte = &HE2
     Public Const HFRD31_pinsEEPROM As Byte = &HE2
+    ' Registers of that memory holding the adapter's settings byte and its power-on copy. The byte:
+    ' bit 0 RX output off, bit 1 TX output off, bit 2 RX pre-emphasis 6 dB (else 3 dB), bits 4-3 TX
+    ' pre-emphasis 3, 6, 9 or 12 dB.
+    Public Const HFRD31_SettingsRAM As Byte = &H0
+    Public Const HFRD31_SettingsEEPROM As Byte = &H80
     Public Const ModuleQSFP As Byte = &HA0
 
     '-ID table values-----------------------------------------------

@@ -1,5 +1,5 @@
 ' Stand-in for USB HID access to the HFRD-31.0 adapter, and for the adapter itself with the QSFP
-' module behind it (a device, not rebuilt here; shared/QSFP-MAP.md describes it). One exchange is an
+' module behind it (a device, not rebuilt here). One exchange is an
 ' output report (a command byte, then its arguments) and an input report whose first byte is
 ' donebyte, or FailureCode when the command failed.
 Friend Class Hid

@@ -90,6 +90,10 @@ Public Class ColorLED
         painter.SmoothingMode = System.Drawing.Drawing2D.SmoothingMode.AntiAlias
         painter.FillPath(ghibli, leddisp)
         painter.DrawPath(pingpong, leddisp)
+        painter.Dispose()
+        pingpong.Dispose()
+        ghibli.Dispose()
+        leddisp.Dispose()
     End Sub
 
     Private Sub ColorLED_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged

@@ -41,9 +41,9 @@ Public Class ColorLED
         ' The ellipse is inset so its one-pixel outline stays inside the control; a 16 by 16
         ' control gives a 13 by 13 circle at 1,1.
         leddisp.AddEllipse(1, 1, Me.Width - 3, Me.Height - 3)
-        Dim ghibli As New System.Drawing.Drawing2D.PathGradientBrush(leddisp)
-        Dim gashogi() As System.Drawing.Color = New System.Drawing.Color() {System.Drawing.Color.LightGray}
-        Dim pingpong As Pen = New Pen(System.Drawing.Color.DarkSlateGray, 1)
+        Dim brush As New System.Drawing.Drawing2D.PathGradientBrush(leddisp)
+        Dim edgeColors() As System.Drawing.Color = New System.Drawing.Color() {System.Drawing.Color.LightGray}
+        Dim outline As Pen = New Pen(System.Drawing.Color.DarkSlateGray, 1)
         Dim painter As Graphics
         painter = Me.CreateGraphics
         painter.Clear(BackColor)
@@ -53,46 +53,46 @@ Public Class ColorLED
             If illum Then
                 Select Case index
                     Case 0
-                        gashogi(0) = System.Drawing.Color.Black
-                        pingpong.Color = System.Drawing.Color.DarkSlateGray
+                        edgeColors(0) = System.Drawing.Color.Black
+                        outline.Color = System.Drawing.Color.DarkSlateGray
                     Case 1
-                        gashogi(0) = System.Drawing.Color.Sienna
-                        pingpong.Color = System.Drawing.Color.SaddleBrown
+                        edgeColors(0) = System.Drawing.Color.Sienna
+                        outline.Color = System.Drawing.Color.SaddleBrown
                     Case 2
-                        gashogi(0) = System.Drawing.Color.OrangeRed
-                        pingpong.Color = System.Drawing.Color.DarkRed
+                        edgeColors(0) = System.Drawing.Color.OrangeRed
+                        outline.Color = System.Drawing.Color.DarkRed
                     Case 3
-                        gashogi(0) = System.Drawing.Color.Orange
-                        pingpong.Color = System.Drawing.Color.DarkOrange
+                        edgeColors(0) = System.Drawing.Color.Orange
+                        outline.Color = System.Drawing.Color.DarkOrange
                     Case 4
-                        gashogi(0) = System.Drawing.Color.Gold
-                        pingpong.Color = System.Drawing.Color.DarkSlateGray
+                        edgeColors(0) = System.Drawing.Color.Gold
+                        outline.Color = System.Drawing.Color.DarkSlateGray
                     Case 5
-                        gashogi(0) = System.Drawing.Color.LimeGreen
-                        pingpong.Color = System.Drawing.Color.DarkGreen
+                        edgeColors(0) = System.Drawing.Color.LimeGreen
+                        outline.Color = System.Drawing.Color.DarkGreen
                     Case 6
-                        gashogi(0) = System.Drawing.Color.Blue
-                        pingpong.Color = System.Drawing.Color.DarkBlue
+                        edgeColors(0) = System.Drawing.Color.Blue
+                        outline.Color = System.Drawing.Color.DarkBlue
                     Case 7
-                        gashogi(0) = System.Drawing.Color.Purple
-                        pingpong.Color = System.Drawing.Color.Indigo
+                        edgeColors(0) = System.Drawing.Color.Purple
+                        outline.Color = System.Drawing.Color.Indigo
                 End Select
             Else
-                gashogi(0) = System.Drawing.Color.LightGray
-                pingpong.Color = System.Drawing.Color.DarkSlateGray
+                edgeColors(0) = System.Drawing.Color.LightGray
+                outline.Color = System.Drawing.Color.DarkSlateGray
             End If
         Else
-            gashogi(0) = System.Drawing.Color.LightGray
-            pingpong.Color = System.Drawing.Color.WhiteSmoke
+            edgeColors(0) = System.Drawing.Color.LightGray
+            outline.Color = System.Drawing.Color.WhiteSmoke
         End If
         ' Only the edge colour is set; the brush shades from it towards its centre colour.
-        ghibli.SurroundColors = gashogi
+        brush.SurroundColors = edgeColors
         painter.SmoothingMode = System.Drawing.Drawing2D.SmoothingMode.AntiAlias
-        painter.FillPath(ghibli, leddisp)
-        painter.DrawPath(pingpong, leddisp)
+        painter.FillPath(brush, leddisp)
+        painter.DrawPath(outline, leddisp)
         painter.Dispose()
-        pingpong.Dispose()
-        ghibli.Dispose()
+        outline.Dispose()
+        brush.Dispose()
         leddisp.Dispose()
     End Sub
 

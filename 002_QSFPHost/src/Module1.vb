@@ -151,61 +151,51 @@ Module Module1
     Public DeviceTechPopUp As String
     '-functions ----------------------------------------------------------
     Function MonToDec(ByRef Upper As Byte, ByRef Lower As Byte) As Double
-        Dim temp(15) As Integer
-        Dim temp2() As Integer
-        ReDim temp2(7)
-        Dim temp3() As Integer
-        ReDim temp3(7)
-        Dim TempVal As Double
+        Dim bits(15) As Integer
+        Dim upperBits() As Integer
+        Dim lowerBits() As Integer
         Dim Count As Integer
 
         ' For a Byte argument, MaxDig is at most 7, so both arrays always have exactly 8 entries
         ' for the loops below.
-        temp2 = dectobinary(Upper)
-        temp3 = dectobinary(Lower)
+        upperBits = dectobinary(Upper)
+        lowerBits = dectobinary(Lower)
         
         ' Lower fills bit weights 0 to 7 and Upper fills 8 to 15, because index n means weight
         ' 2^n.
         For Count = 0 To 7
-            temp(Count) = temp3(Count)
+            bits(Count) = lowerBits(Count)
         Next Count
 
         For Count = 8 To 15
-            temp(Count) = temp2(Count - 8)
+            bits(Count) = upperBits(Count - 8)
         Next Count
 
 
-        TempVal = binarytodec(temp)
-
-        Return TempVal
+        Return binarytodec(bits)
     End Function
     ''' <summary>
     ''' Performs the same steps as MonToDec and returns the same result.
     ''' </summary>
     Function MonToDec2(ByRef Upper As Byte, ByRef Lower As Byte) As Double
-        Dim temp(15) As Integer
-        Dim temp2() As Integer
-        ReDim temp2(7)
-        Dim temp3() As Integer
-        ReDim temp3(7)
-        Dim TempVal As Double
+        Dim bits(15) As Integer
+        Dim upperBits() As Integer
+        Dim lowerBits() As Integer
         Dim Count As Integer
 
-        temp2 = dectobinary(Upper)
-        temp3 = dectobinary(Lower)
+        upperBits = dectobinary(Upper)
+        lowerBits = dectobinary(Lower)
 
         For Count = 0 To 7
-            temp(Count) = temp3(Count)
+            bits(Count) = lowerBits(Count)
         Next Count
 
         For Count = 8 To 15
-            temp(Count) = temp2(Count - 8)
+            bits(Count) = upperBits(Count - 8)
         Next Count
 
 
-        TempVal = binarytodec(temp)
-
-        Return TempVal
+        Return binarytodec(bits)
     End Function
     '------------------------------'
     Function binarytodec(ByVal BinValue() As Integer) As Double
@@ -219,19 +209,19 @@ Module Module1
     End Function
     '------------------------------'
     Function dectobinary(ByRef DecValue As Integer) As Integer()
-        Dim tempdecvalue(15) As Double
-        Dim tempdecval As Double
+        Dim powers(15) As Double
+        Dim remainder As Double
         Dim returnvalue(15) As Integer
         Dim count As Integer
         Dim MaxDig As Integer
-        tempdecval = DecValue
-        For count = LBound(tempdecvalue) To UBound(tempdecvalue)
-            tempdecvalue(count) = 2 ^ count
+        remainder = DecValue
+        For count = LBound(powers) To UBound(powers)
+            powers(count) = 2 ^ count
         Next
         ' MaxDig ends on the highest power of two not above DecValue, because later matches
         ' overwrite earlier ones.
-        For count = LBound(tempdecvalue) To UBound(tempdecvalue)
-            If DecValue >= tempdecvalue(count) Then
+        For count = LBound(powers) To UBound(powers)
+            If DecValue >= powers(count) Then
                 MaxDig = count
             End If
         Next
@@ -245,13 +235,13 @@ Module Module1
         ' Greedy subtraction from the top bit down. Each power that still fits sets its bit and is
         ' removed from the remainder.
         For count = MaxDig To LBound(returnvalue) Step -1
-            If tempdecval = tempdecvalue(count) Or tempdecval > tempdecvalue(count) Then
+            If remainder = powers(count) Or remainder > powers(count) Then
                 returnvalue(count) = 1
             Else
                 returnvalue(count) = 0
             End If
             If returnvalue(count) = 1 Then
-                tempdecval -= tempdecvalue(count)
+                remainder -= powers(count)
             End If
 
         Next

@@ -4,17 +4,17 @@ Imports QSFP_Host
 
 Public Class StartTests
     <Fact>
-    Public Sub MainWindowHasSevenTabsAndPart7ControlsAreParented()
+    Public Sub MainWindowHasSevenTabsAndHFRD31SettingsControlsAreParented()
         Using f As New Form1()
             Assert.Equal(7, f.TabControl1.TabPages.Count)
             Assert.False(f.TabControl1.Enabled)
-            Dim part7 As Control() = {f.Label176, f.Label177, f.Label178, f.TempCalRead, f.TempCalWrite, f.TempGainUpDn, f.TempOffsetUpDn,
+            Dim settingsControls As Control() = {f.Label176, f.Label177, f.Label178, f.TempCalRead, f.TempCalWrite, f.TempGainUpDn, f.TempOffsetUpDn,
                 f.VccCalBox, f.Label179, f.Label180, f.Label181, f.VccCalRead, f.VccCalWrite, f.VccGainUpDn, f.VccOffsetUpDn,
                 f.HFRD31_PowerOnSettings, f.RX_PEbox, f.RX_PE_3dB, f.RX_PE_6dB, f.TX_PEbox, f.TX_PE_3dB, f.TX_PE_6dB, f.TX_PE_9dB, f.TX_PE_12dB,
                 f.RX_OutputENbox, f.RX_Out_ON, f.RX_Out_OFF, f.TX_OutputENbox, f.TX_Out_ON, f.TX_Out_OFF, f.PowerON_Default, f.PowerON_Recall, f.PowerON_Save,
                 f.CommStatusGroup, f.InitComm, f.CommStatus, f.ModPresent_YES_LED, f.ModPresent_NO_LED, f.Label168, f.Label169,
                 f.CommStatusOK_LED, f.CommStatusWarning_LED, f.Label153, f.Label152}
-            For Each c As Control In part7
+            For Each c As Control In settingsControls
                 Assert.NotEqual("", c.Name)
                 Assert.Same(f, c.FindForm())
             Next

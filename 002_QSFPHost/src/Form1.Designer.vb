@@ -1047,13 +1047,13 @@ Partial Class Form1
         Me.FlagWarnGroupBox.Controls.Add(Me.Label17)
         Me.FlagWarnGroupBox.Controls.Add(Me.Label18)
 
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
-        InitializeComponentPart6()
-        InitializeComponentPart7()
-        InitializeComponentPart8()
+        InitializeMonitorFlags()
+        InitializeAlarmWarnMasks()
+        InitializeStatusMasksAndControls()
+        InitializeIdentification()
+        InitializeReadWriteByteAndOptions()
+        InitializeHFRD31Settings()
+        InitializeCommunicationAndHostSupply()
 
     End Sub
 

@@ -8,7 +8,7 @@ Partial Friend Class Form1
     ' Do not modify it using the code editor.
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart7()
+    Private Sub InitializeHFRD31Settings()
         '
         'Label176
         '

@@ -14,7 +14,7 @@ Partial Friend Class Form1
     ' Do not modify it using the code editor.
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart8()
+    Private Sub InitializeCommunicationAndHostSupply()
         '
         'CommStatusOK_LED
         '

@@ -3,7 +3,7 @@ Partial Class Form1
 
 #Region " Windows Form Designer generated code "
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart6()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeReadWriteByteAndOptions()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         '
         'PasswordEnter

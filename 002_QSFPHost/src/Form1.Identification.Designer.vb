@@ -2,7 +2,7 @@ Partial Class Form1
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeIdentification()
         Me.Label47.Location = New System.Drawing.Point(10, 46)
         Me.Label47.Name = "Label47"
         Me.Label47.Size = New System.Drawing.Size(28, 13)

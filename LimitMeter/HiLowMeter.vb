@@ -151,7 +151,7 @@ Public Class HiLowMeter
                 .Minimum = CDec(low)
                 .Maximum = CDec(high)
                 .Increment = CDec(stepValue)
-                .DecimalPlaces = Math.Max(0, CInt(places))
+                .DecimalPlaces = Math.Max(0, places)
                 .Width = boxWidth
                 .Location = New Point(barWidth + 8, i * Math.Max(0, barHeight - .Height) \ 3)
                 .Value = CDec(Math.Min(Math.Max(limits(i), low), high))
@@ -164,7 +164,7 @@ Public Class HiLowMeter
     Private Sub Box_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         If arranging Then Return
         Dim box As NumericUpDown = CType(sender, NumericUpDown)
-        limits(CInt(box.Tag)) = CDbl(box.Value)
+        limits(CInt(box.Tag)) = box.Value
         Me.Invalidate()
     End Sub
 

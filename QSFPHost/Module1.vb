@@ -253,10 +253,10 @@ Module Module1
     ''' {1,1,...} gives 3. Value must have at least 2 entries.
     ''' </summary>
     Function CutTo2(ByRef Value() As Integer) As Integer
-        ' temp(2) is never set and stays 0, so it adds nothing to the sum.
-        Dim temp(2) As Integer
-        temp(0) = Value(0)
-        temp(1) = Value(1)
-        Return binarytodec(temp)
+        ' bits(2) is never set and stays 0, so it adds nothing to the sum.
+        Dim bits(2) As Integer
+        bits(0) = Value(0)
+        bits(1) = Value(1)
+        Return binarytodec(bits)
     End Function
 End Module
